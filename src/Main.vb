@@ -95,9 +95,9 @@ Public Class Main
     Public Function CheckUserKeyStatus() 'Checking to see if the User has authenticated on this device, i.e. is their userKey present in the Registry?
         Dim userKeyDecryptedValue As String
 
-        ' Only a value missing from the Registry returns False. Any stored value, even an empty
-        ' one, is passed to Decrypt and saved to My.Settings.
-        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\FendaTec, Inc.\GarmeLix - Desktop", "userKey", Nothing) Is Nothing Then 'The key doesn't exist in the Registry
+        ' A value missing from the Registry, or the empty one that Logout leaves, returns False.
+        ' Any other stored value is passed to Decrypt and saved to My.Settings.
+        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\FendaTec, Inc.\GarmeLix - Desktop", "userKey", Nothing) = "" Then 'The key doesn't exist in the Registry, or Logout emptied it
             WriteToLogger("The user key was NOT previously set.", Color.Black)
             Return (False)
         Else
