@@ -1,0 +1,8 @@
+''' <summary>
+''' The Help menu's Contact Us window.
+''' </summary>
+Public Class ContactUs
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
+End Class
