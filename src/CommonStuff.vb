@@ -19,10 +19,14 @@ Module CommonStuff
     Public Const GarmeLixRegistryKey As String = "HKEY_CURRENT_USER\Software\FendaTec, Inc.\GarmeLix - Desktop"
 
     Public Sub WriteToLogger(text As String, colour As Color)
+        Dim line As String = Now.ToString("yyyy-MM-dd HH:mm:ss") & "  " & text & vbLf
         With ActivityLogger.rtcLogger
-            .SelectionStart = .TextLength
+            ' Colouring text needs the control's window, as on Windows; made later, Mono's window
+            ' would drop the colours of the lines already logged.
+            Dim window As IntPtr = .Handle
+            .AppendText(line)
+            .Select(.TextLength - line.Length, line.Length)
             .SelectionColor = colour
-            .AppendText(Now.ToString("yyyy-MM-dd HH:mm:ss") & "  " & text & vbLf)
         End With
     End Sub
 

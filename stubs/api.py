@@ -2,7 +2,7 @@
 
 Users, orgs and geofences come from data.json beside this file; declared emergencies are kept in
 memory. It listens on the address that DefaultAPIUrl2 names in src/App.config."""
-import json, os, re, struct, zlib
+import json, os, re, struct, sys, zlib
 import xml.etree.ElementTree as ET
 from http.server import BaseHTTPRequestHandler, ThreadingHTTPServer
 from urllib.parse import urlparse
@@ -94,4 +94,8 @@ class Handler(BaseHTTPRequestHandler):
 if __name__ == '__main__':
     config = ET.parse(os.path.join(HERE, '..', 'src', 'App.config'))
     url = urlparse(config.find(".//add[@key='DefaultAPIUrl2']").get('value'))
-    ThreadingHTTPServer((url.hostname, url.port), Handler).serve_forever()
+    try:
+        server = ThreadingHTTPServer((url.hostname, url.port), Handler)
+    except OSError as error:
+        sys.exit(f'stand-in API not started at {url.netloc}: {error}')
+    server.serve_forever()
