@@ -7,7 +7,7 @@ cd "$(dirname "$0")"
 SUDO=$([ "$(id -u)" = 0 ] || echo sudo)
 
 missing=""
-for package in mono-complete xvfb xauth cups printer-driver-cups-pdf; do
+for package in mono-complete xvfb xauth libx11-dev cups printer-driver-cups-pdf; do
     dpkg -s "$package" >/dev/null 2>&1 || missing="$missing $package"
 done
 if [ -n "$missing" ]; then
