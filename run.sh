@@ -16,6 +16,7 @@ if [ -n "$missing" ]; then
 fi
 
 pgrep -x cupsd >/dev/null || $SUDO cupsd
+for try in 1 2 3 4 5 6 7 8 9 10; do [ "$(lpstat -r 2>/dev/null)" = "scheduler is running" ] && break; sleep 0.5; done
 lpstat -p PDF >/dev/null 2>&1 || $SUDO lpadmin -p PDF -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd -E 2>/dev/null
 $SUDO lpadmin -d PDF
 

@@ -32,7 +32,9 @@ Module CommonStuff
 
     Public Function HaveInternetConnection() As Boolean
         Try
-            GetRESTData(DefaultAPIUrl2)
+            Using client As New WebClient()
+                client.DownloadString(DefaultAPIUrl2)
+            End Using
             Return True
         Catch ex As WebException
             Return False
