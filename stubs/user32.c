@@ -1,7 +1,8 @@
-/* Stand-in for the two User32.dll functions that Main declares, for Mono on Linux: App.config maps
-   User32.dll to this libuser32.so, which the project file builds. RegisterHotKey grabs the key on
-   the X display; when it is pressed, a thread posts WM_HOTKEY with the hotkey's id to the window,
-   in the form of Mono's own posted messages, so that Main's WndProc gets it as on Windows. */
+/* Stand-in for User32.dll's RegisterHotKey, the one of Main's two declared functions that it calls,
+   for Mono on Linux: App.config maps User32.dll to this libuser32.so, which the project file
+   builds. RegisterHotKey grabs the key on the X display; when it is pressed, a thread posts
+   WM_HOTKEY with the hotkey's id to the window, in the form of Mono's own posted messages, so
+   that Main's WndProc gets it as on Windows. */
 #include <X11/Xlib.h>
 #include <pthread.h>
 
@@ -74,20 +75,6 @@ int RegisterHotKey(void *hwnd, int id, int fsModifiers, int vk)
     hotkeys[slot].keycode = keycode;
     XGrabKey(display, keycode, modifiers, DefaultRootWindow(display), True, GrabModeAsync, GrabModeAsync);
     XFlush(display);
-    pthread_mutex_unlock(&lock);
-    return 1;
-}
-
-int UnregisterHotKey(void *hwnd, int id)
-{
-    pthread_mutex_lock(&lock);
-    for (int i = 0; i < hotkey_count; i++) {
-        if (hotkeys[i].window == (Window)hwnd && hotkeys[i].id == id) {
-            XUngrabKey(display, hotkeys[i].keycode, hotkeys[i].modifiers, DefaultRootWindow(display));
-            hotkeys[i] = hotkeys[--hotkey_count];
-            XFlush(display);
-        }
-    }
     pthread_mutex_unlock(&lock);
     return 1;
 }
