@@ -15,9 +15,13 @@ if [ -n "$missing" ]; then
     DEBIAN_FRONTEND=noninteractive $SUDO apt-get install -y -qq $missing
 fi
 
-pgrep -x cupsd >/dev/null || $SUDO cupsd
-for try in 1 2 3 4 5 6 7 8 9 10; do [ "$(lpstat -r 2>/dev/null)" = "scheduler is running" ] && break; sleep 0.5; done
-lpstat -p PDF >/dev/null 2>&1 || $SUDO lpadmin -p PDF -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd -E 2>/dev/null
+# A scheduler that is still going away is waited for, then started again.
+for try in $(seq 40); do
+    [ "$(lpstat -r 2>/dev/null)" = "scheduler is running" ] && break
+    pgrep -x cupsd >/dev/null || $SUDO cupsd
+    sleep 0.5
+done
+lpstat -p PDF >/dev/null 2>&1 || $SUDO lpadmin -p PDF -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd -E
 $SUDO lpadmin -d PDF
 
 python3 stubs/api.py &
@@ -32,7 +36,9 @@ export MONO_IOMAP=all
 case "$1" in
     test)
         # The tests sign in, log out and save settings: they get a home of their own.
-        runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
+        # NuGet names its packages folder itself: HOME may be unset, as it is under CI.
+        packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
+        runner="${packages%/}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
         HOME=$(mktemp -d) $gui mono "$runner" tests/bin/Debug/net48/WelvoTo.Tests.dll -noshadow ;;
     start)
         $gui mono src/bin/Debug/net48/WelvoTo.exe ;;
