@@ -128,9 +128,12 @@ Public Class Main
     End Sub
 
     Public Sub GetUserCounts()
-        ' This runs on every tick, so while offline a message box can appear every 20 seconds.
+        ' This runs on every tick. While offline, the timer waits while the box is open, so the
+        ' next box appears 20 seconds after the last one is closed and the boxes do not pile up.
         If HaveInternetConnection() = False Then
+            Timer1.Enabled = False
             MsgBox("This computer is not connected to the Internet." & vbCrLf & "Check the network connection and try again.")
+            Timer1.Enabled = True
             WriteToLogger("This computer is not connected to the Internet. Check the network connection and try again.", GarmeLixRed)
         Else
             Try
@@ -175,7 +178,8 @@ Public Class Main
 
     ''' <summary>
     ''' The values are overwritten with empty strings rather than deleted, so the Registry values
-    ''' still exist after logout.
+    ''' still exist after logout. The decrypted key that CheckUserKeyStatus saved to My.Settings
+    ''' is emptied too.
     ''' </summary>
     Private Sub Logout_Click(sender As Object, e As EventArgs) Handles LogoutMenuItem.Click
         'LOGOUT
@@ -185,6 +189,8 @@ Public Class Main
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\FendaTec, Inc.\GarmeLix - Desktop", "userLon", "")
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\FendaTec, Inc.\GarmeLix - Desktop", "userDefaultOrgID", "")
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\FendaTec, Inc.\GarmeLix - Desktop", "userDefaultGeofenceID", "")
+        My.Settings.UserKey = ""
+        My.Settings.Save()
         WriteToLogger("The user credentials have now been wiped", Color.Black)
         ' Login is shown before this form closes.
         Login.Show()

@@ -59,6 +59,8 @@ Public Class SignInTests
 
                        MyProject.Forms.Main.LogoutMenuItem.PerformClick()
                        Assert.True(MyProject.Forms.Login.Visible)
+                       MySettings.Default.Reload()
+                       Assert.Equal("", MySettings.Default.UserKey)
                        Assert.False(MyProject.Forms.Main.CheckUserKeyStatus())
                    End Sub)
     End Sub
