@@ -1,6 +1,6 @@
 Imports WelvoTo.My
 
-''' <summary>Job 3, the counts poll; job 4, declaring; job 5, the defaults.</summary>
+''' <summary>The counts poll, declaring an emergency and the defaults.</summary>
 Public Class EmergencyTests
     Private Sub ClickPanicButton(main As Main)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.PictureBox1, {EventArgs.Empty})

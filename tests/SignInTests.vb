@@ -1,6 +1,6 @@
 Imports WelvoTo.My
 
-''' <summary>Job 1, the start, and job 9, log out.</summary>
+''' <summary>The start, signing in and logging out.</summary>
 Public Class SignInTests
     Private Function StoredUserKey() As String
         Return My.Computer.Registry.GetValue(GarmeLixRegistryKey, "userKey", Nothing)

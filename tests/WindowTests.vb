@@ -1,8 +1,8 @@
 Imports System.IO
 Imports WelvoTo.My
 
-''' <summary>Job 6, the activity log; jobs 7 and 8, user details and diagnostics; jobs 10 and 11, the
-''' Help and File menus; and the hotkeys.</summary>
+''' <summary>The activity log, user details and diagnostics, the Help and File menus, and the
+''' hotkeys.</summary>
 Public Class WindowTests
     <Fact>
     Public Sub TheActivityLoggerSavesTheLoggedLinesAsRtfAndPrintsThemPageByPage()
