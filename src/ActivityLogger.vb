@@ -16,7 +16,7 @@ Public Class ActivityLogger
         StringToPrint = rtcLogger.Text
         PrintDocument1.Print()
     End Sub
-    Private Sub prnDoc_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) _
+    Private Sub PrintDocument1_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) _
                Handles PrintDocument1.PrintPage
 
         'e sender is the PrintPageEventArgs 
@@ -67,7 +67,7 @@ Public Class ActivityLogger
         btnSave.ForeColor = System.Drawing.Color.White
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnSave.Click
+    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ' Saves Rtf, not Text, to keep formatting, and overwrites the same file each time.
         System.IO.File.WriteAllText(CommonStuff.LogOutput & "\ActivityLogger.rtf", rtcLogger.Rtf)
     End Sub
