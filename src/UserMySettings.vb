@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class UserMySettings
     Private Sub UserMySettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        btnSendDiags.BackColor = Color.FromArgb(92, 184, 225)
+        btnSendDiags.BackColor = CommonStuff.GarmeLixBlue
         btnSendDiags.ForeColor = Color.White
         lblUserKey.Text = My.Settings.UserKey
         lblUserID.Text = My.Settings.UserID
