@@ -40,8 +40,7 @@ Public Class Main
     ''' </summary>
     Protected Overrides Sub WndProc(ByRef m As Message) 'Checking to see if one of the registered hotkeys has been triggered
         If m.Msg = WM_HOTKEY Then
-            Dim keyid As IntPtr = m.WParam
-            Select Case keyid.ToString
+            Select Case m.WParam.ToString
                 Case "100"
                     CreateEmergencyEnhanced.Show()
                     WriteToLogger("Hotkey triggered, displaying emergency countdown window", Color.Brown)
@@ -73,13 +72,13 @@ Public Class Main
 
         ' The hotkeys are bound to this form's handle, so WM_HOTKEY reaches only this form's
         ' WndProc.
-        NativeMethods.RegisterHotKey(Me.Handle, 100, MOD_ALT, 80) 'Alt + P Triggers pulling up the "Create Emergency window"
+        NativeMethods.RegisterHotKey(Me.Handle, 100, MOD_ALT, Keys.P) 'Alt + P Triggers pulling up the "Create Emergency window"
 
-        NativeMethods.RegisterHotKey(Me.Handle, 101, MOD_ALT, 76) 'ALT + L displays the Activity Logger
+        NativeMethods.RegisterHotKey(Me.Handle, 101, MOD_ALT, Keys.L) 'ALT + L displays the Activity Logger
 
-        NativeMethods.RegisterHotKey(Me.Handle, 102, MOD_ALT, 85) ' ALT + U pulls up the User Info page
+        NativeMethods.RegisterHotKey(Me.Handle, 102, MOD_ALT, Keys.U) ' ALT + U pulls up the User Info page
 
-        NativeMethods.RegisterHotKey(Me.Handle, 103, MOD_ALT, 77) 'ALT + M Opens the Map form
+        NativeMethods.RegisterHotKey(Me.Handle, 103, MOD_ALT, Keys.M) 'ALT + M Opens the Map form
 
         WriteToLogger("Hotkeys registered", Color.Black)
 
@@ -137,7 +136,7 @@ Public Class Main
             WriteToLogger("This computer is not connected to the Internet. Check the network connection and try again.", GarmeLixRed)
         Else
             Try
-                Dim requestUrl As String = (DefaultAPIUrl2 + "/platform/" + My.Settings.UserID + "/" + "counts" + "?lat=" + My.Settings.Lat + "&lon=" + My.Settings.Lon)
+                Dim requestUrl As String = (DefaultAPIUrl2 + "/platform/" + My.Settings.UserID + "/counts?lat=" + My.Settings.Lat + "&lon=" + My.Settings.Lon)
                 ' A response that is not a JSON array makes this cast throw, and the Catch below
                 ' logs it.
                 Dim jArray As JArray = CType(GetRESTData(requestUrl), JArray)
